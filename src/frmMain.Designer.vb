@@ -458,6 +458,7 @@ Partial Class frmMain
         Me.cbxBackupSet1.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
         Me.cbxBackupSet1.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
         Me.cbxBackupSet1.BackColor = System.Drawing.SystemColors.Window
+        Me.cbxBackupSet1.DisplayMember = "Name"
         Me.cbxBackupSet1.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.cbxBackupSet1.FormattingEnabled = True
         Me.cbxBackupSet1.Location = New System.Drawing.Point(12, 70)
@@ -469,6 +470,7 @@ Partial Class frmMain
         '
         Me.cbxBackupSet2.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
         Me.cbxBackupSet2.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.cbxBackupSet2.DisplayMember = "Name"
         Me.cbxBackupSet2.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.cbxBackupSet2.FormattingEnabled = True
         Me.cbxBackupSet2.Location = New System.Drawing.Point(12, 97)
@@ -480,6 +482,7 @@ Partial Class frmMain
         '
         Me.cbxBackupSet3.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
         Me.cbxBackupSet3.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.cbxBackupSet3.DisplayMember = "Name"
         Me.cbxBackupSet3.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.cbxBackupSet3.FormattingEnabled = True
         Me.cbxBackupSet3.Location = New System.Drawing.Point(12, 124)

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' This is the main window. A link set is stored as
-''' "Backups\&lt;campaign&gt;\&lt;category&gt;\&lt;title&gt;\" holding seven plain text files, one
+''' "Backups/&lt;campaign&gt;/&lt;category&gt;/&lt;title&gt;/" holding seven plain text files, one
 ''' per field.
 ''' </summary>
 Public Class frmMain
@@ -19,8 +19,8 @@ Public Class frmMain
 
         Dim Campaign As String
         ' This is a relative path, so it resolves against the process's current directory.
-        Campaign = "Backups\"
-        ' When "Backups\" does not exist yet, the first list gets no data source. The first Create
+        Campaign = "Backups/"
+        ' When "Backups/" does not exist yet, the first list gets no data source. The first Create
         ' New makes the folder.
         If System.IO.Directory.Exists(Campaign) Then
             cbxBackupSet1.DataSource = My.Computer.FileSystem.GetDirectoryInfo _
@@ -53,17 +53,17 @@ Public Class frmMain
 
     ''' <summary>
     ''' This handles TextChanged, so it runs on every keystroke and on every programmatic Text
-    ''' assignment, not just on list picks. The Text is used as one folder name under "Backups\".
+    ''' assignment, not just on list picks. The Text is used as one folder name under "Backups/".
     ''' </summary>
     Private Sub cbxBackupSet1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxBackupSet1.TextChanged
 
         Dim Campaign, Title As String
-        Campaign = "Backups\"
-        Title = cbxBackupSet1.Text & "\"
+        Campaign = "Backups/"
+        Title = cbxBackupSet1.Text & "/"
         Dim FullDirectory As String = Campaign & Title
 
         ' The Exists check keeps status text from being treated as a folder. For example, "Let's
-        ' Get To Work!" gives "Backups\Let's Get To Work!\", which normally does not exist, so the
+        ' Get To Work!" gives "Backups/Let's Get To Work!/", which normally does not exist, so the
         ' second list is left as it was.
         If System.IO.Directory.Exists(FullDirectory) Then
             cbxBackupSet2.DataSource = My.Computer.FileSystem.GetDirectoryInfo _
@@ -96,9 +96,9 @@ Public Class frmMain
     Private Sub cbxBackupSet2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxBackupSet2.TextChanged
 
         Dim Campaign, Category, Title As String
-        Campaign = "Backups\"
-        Title = cbxBackupSet1.Text & "\"
-        Category = cbxBackupSet2.Text & "\"
+        Campaign = "Backups/"
+        Title = cbxBackupSet1.Text & "/"
+        Category = cbxBackupSet2.Text & "/"
         Dim FullDirectory2 As String = Campaign & Title & Category
 
         If System.IO.Directory.Exists(FullDirectory2) Then
@@ -129,12 +129,12 @@ Public Class frmMain
         Dim Campaign, Category, Title, Order As String
         Dim LoadFile, LoadFile1, LoadFile2, LoadFile3, LoadFile4, LoadFile5, LoadFile6 As String
 
-        Campaign = "Backups\"
-        Title = cbxBackupSet1.Text & "\"
-        Category = cbxBackupSet2.Text & "\"
-        Order = cbxBackupSet3.Text & "\"
-        ' For example, dropdown texts "Summer", "Shoes" and "Ad 1" give "Backups\Summer\Shoes\Ad
-        ' 1\". The seven .txt files are read from that folder.
+        Campaign = "Backups/"
+        Title = cbxBackupSet1.Text & "/"
+        Category = cbxBackupSet2.Text & "/"
+        Order = cbxBackupSet3.Text & "/"
+        ' For example, dropdown texts "Summer", "Shoes" and "Ad 1" give "Backups/Summer/Shoes/Ad
+        ' 1/". The seven .txt files are read from that folder.
         Dim ContactDataDir As String = Campaign & Title & Category & Order
         LoadFile = "campaign.txt"
         LoadFile1 = "category.txt"
@@ -227,12 +227,12 @@ Public Class frmMain
         Dim Campaign, Category, Title, Order As String
         Dim TextBoxData, TextBoxData1, TextBoxData2, TextBoxData3, TextBoxData4, TextBoxData5, TextBoxData6 As String
 
-        Campaign = "Backups\"
-        Title = rtbxCampaign.Text & "\"
-        Category = rtbxCategory.Text & "\"
-        Order = rtbxTitle.Text & "\"
+        Campaign = "Backups/"
+        Title = rtbxCampaign.Text & "/"
+        Category = rtbxCategory.Text & "/"
+        Order = rtbxTitle.Text & "/"
         ' The path comes from the three text boxes, not from the dropdowns. Whatever is typed
-        ' there names the folder, e.g. "Backups\Summer\Shoes\Ad 1\".
+        ' there names the folder, e.g. "Backups/Summer/Shoes/Ad 1/".
         Dim ContactDataDir As String = Campaign & Title & Category & Order
         TextBoxData = "campaign.txt"
         TextBoxData1 = "category.txt"
@@ -244,7 +244,7 @@ Public Class frmMain
         TextBoxData6 = "fb thumbnail.txt"
 
         ' A missing folder is the only case that writes anything, and CreateDirectory also creates
-        ' any missing parent levels, "Backups\" included. An existing folder is left untouched and
+        ' any missing parent levels, "Backups/" included. An existing folder is left untouched and
         ' shows no message.
         If Not System.IO.Directory.Exists(ContactDataDir) Then
             System.IO.Directory.CreateDirectory(ContactDataDir)
@@ -330,10 +330,10 @@ Public Class frmMain
         Dim Campaign, Category, Title, Order As String
         Dim TextBoxData, TextBoxData1, TextBoxData2, TextBoxData3, TextBoxData4, TextBoxData5, TextBoxData6 As String
 
-        Campaign = "Backups\"
-        Title = rtbxCampaign.Text & "\"
-        Category = rtbxCategory.Text & "\"
-        Order = rtbxTitle.Text & "\"
+        Campaign = "Backups/"
+        Title = rtbxCampaign.Text & "/"
+        Category = rtbxCategory.Text & "/"
+        Order = rtbxTitle.Text & "/"
         ' As in Create New, the target folder is named by the current Campaign, Category and Title
         ' text, not by the dropdown selection.
         Dim ContactDataDir As String = Campaign & Title & Category & Order
@@ -378,7 +378,7 @@ Public Class frmMain
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
 
         Dim Campaign As String
-        Campaign = "Backups\"
+        Campaign = "Backups/"
         If System.IO.Directory.Exists(Campaign) Then
             cbxBackupSet1.DataSource = My.Computer.FileSystem.GetDirectoryInfo _
  (Campaign).GetDirectories()
