@@ -80,6 +80,28 @@ Public Class Session
         Pump()
     End Sub
 
+    ''' <summary>
+    ''' Types an item's name into a dropdown a letter at a time, as the keyboard does. Under Mono a
+    ''' pick from the list, or a whole name set at once, that matches the item already selected
+    ''' raises no TextChanged.
+    ''' </summary>
+    Public Sub Pick(ByVal name As String, ByVal item As String)
+        For length = 1 To item.Length
+            Find(Of ComboBox)(name).Text = item.Substring(0, length)
+        Next
+        Pump(200)
+    End Sub
+
+    ''' <summary>The texts that a dropdown shows, sorted.</summary>
+    Public Function Shown(ByVal name As String) As List(Of String)
+        Dim box = Find(Of ComboBox)(name)
+        Return box.Items.Cast(Of Object)().Select(Function(i) box.GetItemText(i)).OrderBy(Function(i) i).ToList()
+    End Function
+
+    Public Function Saved(ByVal setFolder As String, ByVal field As String) As String
+        Return File.ReadAllText(Path.Combine(Folder, "Backups", setFolder, field & ".txt")).TrimEnd(ChrW(10))
+    End Function
+
     Public Sub Type(ByVal name As String, ByVal value As String)
         Find(Of RichTextBox)(name).Text = value
         Pump(200)
