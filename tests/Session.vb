@@ -1,14 +1,13 @@
 ''' <summary>
 ''' One run of the program for a test: a fresh working folder, a loopback server that answers the
 ''' update check (the program's WebClient reaches it as its proxy), and frmMain shown and pumped.
-''' Every message box is recorded as "caption|text" and answered with Answer.
+''' Every message box is recorded as "caption|text" and answered No, or OK where it only informs.
 ''' </summary>
 Public Class Session
     Implements IDisposable
 
     Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Public ReadOnly Messages As New List(Of String)
-    Public Answer As String = "No"
     Public ReadOnly Form As frmMain
     Private ReadOnly Server As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
     Private ReadOnly Closer As New Timer With {.Interval = 50}
@@ -55,7 +54,7 @@ Public Class Session
         For Each box As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
             If box.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(box.Text & "|" & CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
-                Dim button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer)
+                Dim button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "No")
                 If button Is Nothing Then button = box.Controls.OfType(Of Button)().First()
                 button.PerformClick()
             End If
