@@ -246,60 +246,67 @@ Public Class frmMain
         ' A missing folder is the only case that writes anything, and CreateDirectory also creates
         ' any missing parent levels, "Backups/" included. An existing folder is left untouched and
         ' shows no message.
-        If Not System.IO.Directory.Exists(ContactDataDir) Then
-            System.IO.Directory.CreateDirectory(ContactDataDir)
-            ' Dispose releases the handle straight away. File.Create holds the file open with no
-            ' sharing, so the SaveFile calls below could not open it while that stream was alive.
-            System.IO.File.Create(ContactDataDir & TextBoxData).Dispose()
-            System.IO.File.Create(ContactDataDir & TextBoxData1).Dispose()
-            System.IO.File.Create(ContactDataDir & TextBoxData2).Dispose()
-            System.IO.File.Create(ContactDataDir & TextBoxData3).Dispose()
-            System.IO.File.Create(ContactDataDir & TextBoxData4).Dispose()
+        Try
+            If Not System.IO.Directory.Exists(ContactDataDir) Then
+                System.IO.Directory.CreateDirectory(ContactDataDir)
+                ' Dispose releases the handle straight away. File.Create holds the file open with no
+                ' sharing, so the SaveFile calls below could not open it while that stream was alive.
+                System.IO.File.Create(ContactDataDir & TextBoxData).Dispose()
+                System.IO.File.Create(ContactDataDir & TextBoxData1).Dispose()
+                System.IO.File.Create(ContactDataDir & TextBoxData2).Dispose()
+                System.IO.File.Create(ContactDataDir & TextBoxData3).Dispose()
+                System.IO.File.Create(ContactDataDir & TextBoxData4).Dispose()
 
-            System.IO.File.Create(ContactDataDir & TextBoxData5).Dispose()
-            System.IO.File.Create(ContactDataDir & TextBoxData6).Dispose()
+                System.IO.File.Create(ContactDataDir & TextBoxData5).Dispose()
+                System.IO.File.Create(ContactDataDir & TextBoxData6).Dispose()
 
-            rtbxCampaign.SaveFile(ContactDataDir & TextBoxData, _
-             RichTextBoxStreamType.PlainText)
-            rtbxCategory.SaveFile(ContactDataDir & TextBoxData1, _
-             RichTextBoxStreamType.PlainText)
-            rtbxTitle.SaveFile(ContactDataDir & TextBoxData2, _
-             RichTextBoxStreamType.PlainText)
-            rtbxLink.SaveFile(ContactDataDir & TextBoxData3, _
-             RichTextBoxStreamType.PlainText)
-            rtbxWebsite.SaveFile(ContactDataDir & TextBoxData4, _
-             RichTextBoxStreamType.PlainText)
+                rtbxCampaign.SaveFile(ContactDataDir & TextBoxData, _
+                 RichTextBoxStreamType.PlainText)
+                rtbxCategory.SaveFile(ContactDataDir & TextBoxData1, _
+                 RichTextBoxStreamType.PlainText)
+                rtbxTitle.SaveFile(ContactDataDir & TextBoxData2, _
+                 RichTextBoxStreamType.PlainText)
+                rtbxLink.SaveFile(ContactDataDir & TextBoxData3, _
+                 RichTextBoxStreamType.PlainText)
+                rtbxWebsite.SaveFile(ContactDataDir & TextBoxData4, _
+                 RichTextBoxStreamType.PlainText)
 
-            rtbxDescription.SaveFile(ContactDataDir & TextBoxData5, _
-             RichTextBoxStreamType.PlainText)
-            rtbxFBThumbnail.SaveFile(ContactDataDir & TextBoxData6, _
-             RichTextBoxStreamType.PlainText)
+                rtbxDescription.SaveFile(ContactDataDir & TextBoxData5, _
+                 RichTextBoxStreamType.PlainText)
+                rtbxFBThumbnail.SaveFile(ContactDataDir & TextBoxData6, _
+                 RichTextBoxStreamType.PlainText)
 
 
-            ' Only the top-level list is rebuilt. The lower dropdowns are disabled below until the
-            ' user picks from the top again.
-            If System.IO.Directory.Exists(Campaign) Then
-                cbxBackupSet1.DataSource = My.Computer.FileSystem.GetDirectoryInfo _
-     (Campaign).GetDirectories()
+                ' Only the top-level list is rebuilt. The lower dropdowns are disabled below until the
+                ' user picks from the top again.
+                If System.IO.Directory.Exists(Campaign) Then
+                    cbxBackupSet1.DataSource = My.Computer.FileSystem.GetDirectoryInfo _
+         (Campaign).GetDirectories()
 
+                End If
+
+                rtbxCampaign.Clear()
+                rtbxCategory.Clear()
+                rtbxTitle.Clear()
+                rtbxLink.Clear()
+                rtbxWebsite.Clear()
+                rtbxDescription.Clear()
+                rtbxFBThumbnail.Clear()
+
+
+                ' Setting this Text raises the first dropdown's handler with a name that normally
+                ' matches no folder, so no set is loaded.
+                cbxBackupSet1.Text = "Backup Files Created!"
+
+                cbxBackupSet2.Enabled = False
+                cbxBackupSet3.Enabled = False
             End If
-
-            rtbxCampaign.Clear()
-            rtbxCategory.Clear()
-            rtbxTitle.Clear()
-            rtbxLink.Clear()
-            rtbxWebsite.Clear()
-            rtbxDescription.Clear()
-            rtbxFBThumbnail.Clear()
-
-
-            ' Setting this Text raises the first dropdown's handler with a name that normally
-            ' matches no folder, so no set is loaded.
-            cbxBackupSet1.Text = "Backup Files Created!"
-
-            cbxBackupSet2.Enabled = False
-            cbxBackupSet3.Enabled = False
-        End If
+        Catch ex As Exception
+            ' A name that the file system refuses (too long, or holding a character it does not
+            ' allow) ends here. The timer stops before the message, so the tick is not repeated.
+            tmrCreateNew.Enabled = False
+            MessageBox.Show(ex.Message)
+        End Try
 
         ' This timer works as a one-shot. It stops itself after the first tick whether or not a
         ' folder was created, so each Create New click gives one attempt.

@@ -56,13 +56,17 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub CreateNewRefusesAnEmptyTitleAndLeavesAnExistingSetAlone()
+    Public Sub CreateNewRefusesAnEmptyOrTooLongTitleAndLeavesAnExistingSetAlone()
         Using app As New Session("1.0.0.0", "Summer/Shoes/Ad 1")
             app.Messages.Clear()
             app.Type("rtbxCampaign", "Summer")
             app.Type("rtbxCategory", "Shoes")
             app.Click("btnCreateNew")
             Assert.Equal({"|Cannot Leave Campaign, Category or Title Sections Empty!"}, app.Messages)
+            app.Type("rtbxTitle", New String("a"c, 300))
+            app.Click("btnCreateNew")
+            Assert.Equal(2, app.Messages.Count)
+            Assert.Contains("too long", app.Messages(1))
             app.Type("rtbxTitle", "Ad 1")
             app.Type("rtbxLink", "http://example.test/new")
             app.Click("btnCreateNew")
