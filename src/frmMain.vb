@@ -714,28 +714,32 @@ Public Class frmMain
 
     Private Sub tmrUpdater_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrUpdater.Tick
 
-        Dim WC As New Net.WebClient()
-        ' DownloadString blocks the UI thread until the response arrives.
-        Dim UpdaterInfo As String = WC.DownloadString("http://www.sample-tools.example/products/installs/AdflyLinkMemorizerVersion.txt").ToString 'Grab File Online
+        Try
+            Dim WC As New Net.WebClient()
+            ' DownloadString blocks the UI thread until the response arrives.
+            Dim UpdaterInfo As String = WC.DownloadString("http://www.sample-tools.example/products/installs/AdflyLinkMemorizerVersion.txt").ToString 'Grab File Online
 
-        ' This is a substring test, so the downloaded file may hold other text around the version
-        ' string.
-        If UpdaterInfo.Contains(Application.ProductVersion) Then 'If Online Version Still Equals The Current Version
-            MsgBox("Product Is Up To Date!")
-        Else
-            Dim Title As String = "There Is An Update Available For Your System!" & _
-                                  vbNewLine & _
-                                  " " & _
-                                  vbNewLine & _
-                                  "Would You Like To Update Now?"
+            ' This is a substring test, so the downloaded file may hold other text around the version
+            ' string.
+            If UpdaterInfo.Contains(Application.ProductVersion) Then 'If Online Version Still Equals The Current Version
+                MsgBox("Product Is Up To Date!")
+            Else
+                Dim Title As String = "There Is An Update Available For Your System!" & _
+                                      vbNewLine & _
+                                      " " & _
+                                      vbNewLine & _
+                                      "Would You Like To Update Now?"
 
-            Dim response As MsgBoxResult = MsgBox(Title, MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Update Available!")
+                Dim response As MsgBoxResult = MsgBox(Title, MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Update Available!")
 
-            If response = MsgBoxResult.Yes Then
-                Process.Start("http://www.sample-tools.example/products/adfly-link-memorizer/latest-version/")
+                If response = MsgBoxResult.Yes Then
+                    Process.Start("http://www.sample-tools.example/products/adfly-link-memorizer/latest-version/")
 
+                End If
             End If
-        End If
+        Catch ex As Net.WebException
+            ' Without network access, or with the update server unreachable, the check is skipped.
+        End Try
     End Sub
 
     ''' <summary>

@@ -39,6 +39,14 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub UpdateCheckWithTheServerUnreachableKeepsTheWindowAndSaysNothing()
+        Using app As New Session(Nothing)
+            Assert.Empty(app.Messages)
+            Assert.True(app.Form.Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CreateNewWritesTheSevenFilesAndResetsTheForm()
         Using app As New Session("1.0.0.0")
             app.Type("rtbxCampaign", "Summer")

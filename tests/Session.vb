@@ -22,6 +22,8 @@ Public Class Session
         Server.Start()
         Threading.ThreadPool.QueueUserWorkItem(Sub() Serve(onlineVersion))
         Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", CType(Server.LocalEndpoint, Net.IPEndPoint).Port)
+        ' With no online version the server is closed, so the update check finds it unreachable.
+        If onlineVersion Is Nothing Then Server.Stop()
         AddHandler Closer.Tick, AddressOf CloseMessageBoxes
         Closer.Start()
         Form = New frmMain()
