@@ -147,9 +147,16 @@ Public Class frmMain
 
 
         ' Files load in this order. The first missing or unreadable file ends the loading
-        ' silently, and the boxes after it keep their previous text.
+        ' silently, and the boxes after it stay empty, so no text of the previous set is left.
         Try
             If System.IO.Directory.Exists(ContactDataDir) Then
+                rtbxCampaign.Clear()
+                rtbxCategory.Clear()
+                rtbxTitle.Clear()
+                rtbxLink.Clear()
+                rtbxWebsite.Clear()
+                rtbxDescription.Clear()
+                rtbxFBThumbnail.Clear()
                 ' PlainText stream type reads the file as raw text, matching how SaveFile writes
                 ' it, so no rich formatting is stored.
                 rtbxCampaign.LoadFile(ContactDataDir & LoadFile, _
