@@ -726,9 +726,9 @@ Public Class frmMain
             ' DownloadString blocks the UI thread until the response arrives.
             Dim UpdaterInfo As String = WC.DownloadString("http://www.sample-tools.example/products/installs/AdflyLinkMemorizerVersion.txt").ToString 'Grab File Online
 
-            ' This is a substring test, so the downloaded file may hold other text around the version
-            ' string.
-            If UpdaterInfo.Contains(Application.ProductVersion) Then 'If Online Version Still Equals The Current Version
+            ' The downloaded file may hold other text around the version string, but not digits that
+            ' make it part of a longer version, such as "11.0.0.0" around "1.0.0.0".
+            If System.Text.RegularExpressions.Regex.IsMatch(UpdaterInfo, "(?<![\d.])" & System.Text.RegularExpressions.Regex.Escape(Application.ProductVersion) & "(?!\.?\d)") Then 'If Online Version Still Equals The Current Version
                 MsgBox("Product Is Up To Date!")
             Else
                 Dim Title As String = "There Is An Update Available For Your System!" & _
