@@ -55,7 +55,7 @@ Public Class frmMain
     ''' This handles TextChanged, so it runs on every keystroke and on every programmatic Text
     ''' assignment, not just on list picks. The Text is used as one folder name under "Backups/".
     ''' </summary>
-    Private Sub cbxBackupSet1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxBackupSet1.TextChanged
+    Private Sub cbxBackupSet1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxBackupSet1.TextChanged
 
         Dim Campaign, Title As String
         Campaign = "Backups/"
@@ -93,7 +93,7 @@ Public Class frmMain
     ''' <summary>
     ''' This rebuilds the third list from the folders under the chosen campaign and category.
     ''' </summary>
-    Private Sub cbxBackupSet2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxBackupSet2.TextChanged
+    Private Sub cbxBackupSet2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxBackupSet2.TextChanged
 
         Dim Campaign, Category, Title As String
         Campaign = "Backups/"
@@ -124,7 +124,7 @@ Public Class frmMain
     ''' <summary>
     ''' This loads the seven fields of the set picked across all three dropdowns.
     ''' </summary>
-    Private Sub cbxBackupSet3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxBackupSet3.TextChanged
+    Private Sub cbxBackupSet3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxBackupSet3.TextChanged
 
         Dim Campaign, Category, Title, Order As String
         Dim LoadFile, LoadFile1, LoadFile2, LoadFile3, LoadFile4, LoadFile5, LoadFile6 As String
