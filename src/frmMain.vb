@@ -17,14 +17,14 @@ Public Class frmMain
     ''' </summary>
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim Campaign As String
+        Dim BackupsDir As String
         ' This is a relative path, so it resolves against the process's current directory.
-        Campaign = "Backups/"
+        BackupsDir = "Backups/"
         ' When "Backups/" does not exist yet, the first list gets no data source. The first Create
         ' New makes the folder.
-        If System.IO.Directory.Exists(Campaign) Then
+        If System.IO.Directory.Exists(BackupsDir) Then
             cbxBackupSet1.DataSource = My.Computer.FileSystem.GetDirectoryInfo _
-           (Campaign).GetDirectories
+           (BackupsDir).GetDirectories
         End If
 
         rtbxCampaign.Clear()
@@ -57,10 +57,10 @@ Public Class frmMain
     ''' </summary>
     Private Sub cbxBackupSet1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxBackupSet1.TextChanged
 
-        Dim Campaign, Title As String
-        Campaign = "Backups/"
-        Title = cbxBackupSet1.Text & "/"
-        Dim FullDirectory As String = Campaign & Title
+        Dim BackupsDir, Campaign As String
+        BackupsDir = "Backups/"
+        Campaign = cbxBackupSet1.Text & "/"
+        Dim FullDirectory As String = BackupsDir & Campaign
 
         ' The Exists check keeps status text from being treated as a folder. For example, "Let's
         ' Get To Work!" gives "Backups/Let's Get To Work!/", which normally does not exist, so the
@@ -95,11 +95,11 @@ Public Class frmMain
     ''' </summary>
     Private Sub cbxBackupSet2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxBackupSet2.TextChanged
 
-        Dim Campaign, Category, Title As String
-        Campaign = "Backups/"
-        Title = cbxBackupSet1.Text & "/"
+        Dim BackupsDir, Campaign, Category As String
+        BackupsDir = "Backups/"
+        Campaign = cbxBackupSet1.Text & "/"
         Category = cbxBackupSet2.Text & "/"
-        Dim FullDirectory2 As String = Campaign & Title & Category
+        Dim FullDirectory2 As String = BackupsDir & Campaign & Category
 
         If System.IO.Directory.Exists(FullDirectory2) Then
             cbxBackupSet3.DataSource = My.Computer.FileSystem.GetDirectoryInfo _
@@ -126,16 +126,16 @@ Public Class frmMain
     ''' </summary>
     Private Sub cbxBackupSet3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxBackupSet3.TextChanged
 
-        Dim Campaign, Category, Title, Order As String
+        Dim BackupsDir, Campaign, Category, Title As String
         Dim LoadFile, LoadFile1, LoadFile2, LoadFile3, LoadFile4, LoadFile5, LoadFile6 As String
 
-        Campaign = "Backups/"
-        Title = cbxBackupSet1.Text & "/"
+        BackupsDir = "Backups/"
+        Campaign = cbxBackupSet1.Text & "/"
         Category = cbxBackupSet2.Text & "/"
-        Order = cbxBackupSet3.Text & "/"
+        Title = cbxBackupSet3.Text & "/"
         ' For example, dropdown texts "Summer", "Shoes" and "Ad 1" give "Backups/Summer/Shoes/Ad
         ' 1/". The seven .txt files are read from that folder.
-        Dim ContactDataDir As String = Campaign & Title & Category & Order
+        Dim ContactDataDir As String = BackupsDir & Campaign & Category & Title
         LoadFile = "campaign.txt"
         LoadFile1 = "category.txt"
         LoadFile2 = "title.txt"
@@ -218,10 +218,10 @@ Public Class frmMain
 
     Private Sub btnOpenDirectory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenDirectory.Click
 
-        Dim Campaign As String
-        Campaign = "Backups\"
+        Dim BackupsDir As String
+        BackupsDir = "Backups\"
         ' The relative path is handed to Explorer as is.
-        Process.Start("explorer.exe", Campaign)
+        Process.Start("explorer.exe", BackupsDir)
 
     End Sub
 
@@ -231,16 +231,16 @@ Public Class frmMain
     ''' </summary>
     Private Sub tmrCreateNew_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrCreateNew.Tick
 
-        Dim Campaign, Category, Title, Order As String
+        Dim BackupsDir, Campaign, Category, Title As String
         Dim TextBoxData, TextBoxData1, TextBoxData2, TextBoxData3, TextBoxData4, TextBoxData5, TextBoxData6 As String
 
-        Campaign = "Backups/"
-        Title = rtbxCampaign.Text & "/"
+        BackupsDir = "Backups/"
+        Campaign = rtbxCampaign.Text & "/"
         Category = rtbxCategory.Text & "/"
-        Order = rtbxTitle.Text & "/"
+        Title = rtbxTitle.Text & "/"
         ' The path comes from the three text boxes, not from the dropdowns. Whatever is typed
         ' there names the folder, e.g. "Backups/Summer/Shoes/Ad 1/".
-        Dim ContactDataDir As String = Campaign & Title & Category & Order
+        Dim ContactDataDir As String = BackupsDir & Campaign & Category & Title
         TextBoxData = "campaign.txt"
         TextBoxData1 = "category.txt"
         TextBoxData2 = "title.txt"
@@ -286,9 +286,9 @@ Public Class frmMain
 
                 ' Only the top-level list is rebuilt. The lower dropdowns are disabled below until the
                 ' user picks from the top again.
-                If System.IO.Directory.Exists(Campaign) Then
+                If System.IO.Directory.Exists(BackupsDir) Then
                     cbxBackupSet1.DataSource = My.Computer.FileSystem.GetDirectoryInfo _
-         (Campaign).GetDirectories()
+         (BackupsDir).GetDirectories()
 
                 End If
 
@@ -341,16 +341,16 @@ Public Class frmMain
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
 
-        Dim Campaign, Category, Title, Order As String
+        Dim BackupsDir, Campaign, Category, Title As String
         Dim TextBoxData, TextBoxData1, TextBoxData2, TextBoxData3, TextBoxData4, TextBoxData5, TextBoxData6 As String
 
-        Campaign = "Backups/"
-        Title = rtbxCampaign.Text & "/"
+        BackupsDir = "Backups/"
+        Campaign = rtbxCampaign.Text & "/"
         Category = rtbxCategory.Text & "/"
-        Order = rtbxTitle.Text & "/"
+        Title = rtbxTitle.Text & "/"
         ' As in Create New, the target folder is named by the current Campaign, Category and Title
         ' text, not by the dropdown selection.
-        Dim ContactDataDir As String = Campaign & Title & Category & Order
+        Dim ContactDataDir As String = BackupsDir & Campaign & Category & Title
         TextBoxData = "campaign.txt"
         TextBoxData1 = "category.txt"
         TextBoxData2 = "title.txt"
@@ -391,11 +391,11 @@ Public Class frmMain
     ''' </summary>
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
 
-        Dim Campaign As String
-        Campaign = "Backups/"
-        If System.IO.Directory.Exists(Campaign) Then
+        Dim BackupsDir As String
+        BackupsDir = "Backups/"
+        If System.IO.Directory.Exists(BackupsDir) Then
             cbxBackupSet1.DataSource = My.Computer.FileSystem.GetDirectoryInfo _
- (Campaign).GetDirectories()
+ (BackupsDir).GetDirectories()
         End If
 
         rtbxCampaign.Clear()
@@ -731,13 +731,13 @@ Public Class frmMain
             If System.Text.RegularExpressions.Regex.IsMatch(UpdaterInfo, "(?<![\d.])" & System.Text.RegularExpressions.Regex.Escape(Application.ProductVersion) & "(?!\.?\d)") Then 'If Online Version Still Equals The Current Version
                 MsgBox("Product Is Up To Date!")
             Else
-                Dim Title As String = "There Is An Update Available For Your System!" & _
-                                      vbNewLine & _
-                                      " " & _
-                                      vbNewLine & _
-                                      "Would You Like To Update Now?"
+                Dim Message As String = "There Is An Update Available For Your System!" & _
+                                        vbNewLine & _
+                                        " " & _
+                                        vbNewLine & _
+                                        "Would You Like To Update Now?"
 
-                Dim response As MsgBoxResult = MsgBox(Title, MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Update Available!")
+                Dim response As MsgBoxResult = MsgBox(Message, MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Update Available!")
 
                 If response = MsgBoxResult.Yes Then
                     Process.Start("http://www.sample-tools.example/products/adfly-link-memorizer/latest-version/")
