@@ -60,14 +60,14 @@ Public Class frmMain
         Dim BackupsDir, Campaign As String
         BackupsDir = "Backups/"
         Campaign = cbxBackupSet1.Text & "/"
-        Dim FullDirectory As String = BackupsDir & Campaign
+        Dim CampaignDir As String = BackupsDir & Campaign
 
         ' The Exists check keeps status text from being treated as a folder. For example, "Let's
         ' Get To Work!" gives "Backups/Let's Get To Work!/", which normally does not exist, so the
         ' second list is left as it was.
-        If System.IO.Directory.Exists(FullDirectory) Then
+        If System.IO.Directory.Exists(CampaignDir) Then
             cbxBackupSet2.DataSource = My.Computer.FileSystem.GetDirectoryInfo _
-          (FullDirectory).GetDirectories
+          (CampaignDir).GetDirectories
         End If
 
         rtbxCampaign.Clear()
@@ -99,11 +99,11 @@ Public Class frmMain
         BackupsDir = "Backups/"
         Campaign = cbxBackupSet1.Text & "/"
         Category = cbxBackupSet2.Text & "/"
-        Dim FullDirectory2 As String = BackupsDir & Campaign & Category
+        Dim CategoryDir As String = BackupsDir & Campaign & Category
 
-        If System.IO.Directory.Exists(FullDirectory2) Then
+        If System.IO.Directory.Exists(CategoryDir) Then
             cbxBackupSet3.DataSource = My.Computer.FileSystem.GetDirectoryInfo _
-                  (FullDirectory2).GetDirectories
+                  (CategoryDir).GetDirectories
         End If
 
         rtbxCampaign.Clear()
@@ -135,7 +135,7 @@ Public Class frmMain
         Title = cbxBackupSet3.Text & "/"
         ' For example, dropdown texts "Summer", "Shoes" and "Ad 1" give "Backups/Summer/Shoes/Ad
         ' 1/". The seven .txt files are read from that folder.
-        Dim ContactDataDir As String = BackupsDir & Campaign & Category & Title
+        Dim BackupSetDir As String = BackupsDir & Campaign & Category & Title
         LoadFile = "campaign.txt"
         LoadFile1 = "category.txt"
         LoadFile2 = "title.txt"
@@ -149,7 +149,7 @@ Public Class frmMain
         ' Files load in this order. The first missing or unreadable file ends the loading
         ' silently, and the boxes after it stay empty, so no text of the previous set is left.
         Try
-            If System.IO.Directory.Exists(ContactDataDir) Then
+            If System.IO.Directory.Exists(BackupSetDir) Then
                 rtbxCampaign.Clear()
                 rtbxCategory.Clear()
                 rtbxTitle.Clear()
@@ -159,20 +159,20 @@ Public Class frmMain
                 rtbxFBThumbnail.Clear()
                 ' PlainText stream type reads the file as raw text, matching how SaveFile writes
                 ' it, so no rich formatting is stored.
-                rtbxCampaign.LoadFile(ContactDataDir & LoadFile, _
+                rtbxCampaign.LoadFile(BackupSetDir & LoadFile, _
                  RichTextBoxStreamType.PlainText)
-                rtbxCategory.LoadFile(ContactDataDir & LoadFile1, _
+                rtbxCategory.LoadFile(BackupSetDir & LoadFile1, _
                  RichTextBoxStreamType.PlainText)
-                rtbxTitle.LoadFile(ContactDataDir & LoadFile2, _
+                rtbxTitle.LoadFile(BackupSetDir & LoadFile2, _
                  RichTextBoxStreamType.PlainText)
-                rtbxLink.LoadFile(ContactDataDir & LoadFile3, _
+                rtbxLink.LoadFile(BackupSetDir & LoadFile3, _
                  RichTextBoxStreamType.PlainText)
-                rtbxWebsite.LoadFile(ContactDataDir & LoadFile4, _
+                rtbxWebsite.LoadFile(BackupSetDir & LoadFile4, _
                  RichTextBoxStreamType.PlainText)
 
-                rtbxDescription.LoadFile(ContactDataDir & LoadFile5, _
+                rtbxDescription.LoadFile(BackupSetDir & LoadFile5, _
                  RichTextBoxStreamType.PlainText)
-                rtbxFBThumbnail.LoadFile(ContactDataDir & LoadFile6, _
+                rtbxFBThumbnail.LoadFile(BackupSetDir & LoadFile6, _
                  RichTextBoxStreamType.PlainText)
             End If
         Catch ex As Exception
@@ -240,7 +240,7 @@ Public Class frmMain
         Title = rtbxTitle.Text & "/"
         ' The path comes from the three text boxes, not from the dropdowns. Whatever is typed
         ' there names the folder, e.g. "Backups/Summer/Shoes/Ad 1/".
-        Dim ContactDataDir As String = BackupsDir & Campaign & Category & Title
+        Dim BackupSetDir As String = BackupsDir & Campaign & Category & Title
         TextBoxData = "campaign.txt"
         TextBoxData1 = "category.txt"
         TextBoxData2 = "title.txt"
@@ -254,33 +254,33 @@ Public Class frmMain
         ' any missing parent levels, "Backups/" included. An existing folder is left untouched and
         ' shows no message.
         Try
-            If Not System.IO.Directory.Exists(ContactDataDir) Then
-                System.IO.Directory.CreateDirectory(ContactDataDir)
+            If Not System.IO.Directory.Exists(BackupSetDir) Then
+                System.IO.Directory.CreateDirectory(BackupSetDir)
                 ' Dispose releases the handle straight away. File.Create holds the file open with no
                 ' sharing, so the SaveFile calls below could not open it while that stream was alive.
-                System.IO.File.Create(ContactDataDir & TextBoxData).Dispose()
-                System.IO.File.Create(ContactDataDir & TextBoxData1).Dispose()
-                System.IO.File.Create(ContactDataDir & TextBoxData2).Dispose()
-                System.IO.File.Create(ContactDataDir & TextBoxData3).Dispose()
-                System.IO.File.Create(ContactDataDir & TextBoxData4).Dispose()
+                System.IO.File.Create(BackupSetDir & TextBoxData).Dispose()
+                System.IO.File.Create(BackupSetDir & TextBoxData1).Dispose()
+                System.IO.File.Create(BackupSetDir & TextBoxData2).Dispose()
+                System.IO.File.Create(BackupSetDir & TextBoxData3).Dispose()
+                System.IO.File.Create(BackupSetDir & TextBoxData4).Dispose()
 
-                System.IO.File.Create(ContactDataDir & TextBoxData5).Dispose()
-                System.IO.File.Create(ContactDataDir & TextBoxData6).Dispose()
+                System.IO.File.Create(BackupSetDir & TextBoxData5).Dispose()
+                System.IO.File.Create(BackupSetDir & TextBoxData6).Dispose()
 
-                rtbxCampaign.SaveFile(ContactDataDir & TextBoxData, _
+                rtbxCampaign.SaveFile(BackupSetDir & TextBoxData, _
                  RichTextBoxStreamType.PlainText)
-                rtbxCategory.SaveFile(ContactDataDir & TextBoxData1, _
+                rtbxCategory.SaveFile(BackupSetDir & TextBoxData1, _
                  RichTextBoxStreamType.PlainText)
-                rtbxTitle.SaveFile(ContactDataDir & TextBoxData2, _
+                rtbxTitle.SaveFile(BackupSetDir & TextBoxData2, _
                  RichTextBoxStreamType.PlainText)
-                rtbxLink.SaveFile(ContactDataDir & TextBoxData3, _
+                rtbxLink.SaveFile(BackupSetDir & TextBoxData3, _
                  RichTextBoxStreamType.PlainText)
-                rtbxWebsite.SaveFile(ContactDataDir & TextBoxData4, _
+                rtbxWebsite.SaveFile(BackupSetDir & TextBoxData4, _
                  RichTextBoxStreamType.PlainText)
 
-                rtbxDescription.SaveFile(ContactDataDir & TextBoxData5, _
+                rtbxDescription.SaveFile(BackupSetDir & TextBoxData5, _
                  RichTextBoxStreamType.PlainText)
-                rtbxFBThumbnail.SaveFile(ContactDataDir & TextBoxData6, _
+                rtbxFBThumbnail.SaveFile(BackupSetDir & TextBoxData6, _
                  RichTextBoxStreamType.PlainText)
 
 
@@ -350,7 +350,7 @@ Public Class frmMain
         Title = rtbxTitle.Text & "/"
         ' As in Create New, the target folder is named by the current Campaign, Category and Title
         ' text, not by the dropdown selection.
-        Dim ContactDataDir As String = BackupsDir & Campaign & Category & Title
+        Dim BackupSetDir As String = BackupsDir & Campaign & Category & Title
         TextBoxData = "campaign.txt"
         TextBoxData1 = "category.txt"
         TextBoxData2 = "title.txt"
@@ -362,22 +362,22 @@ Public Class frmMain
 
         ' Save only overwrites an existing set. If the folder does not exist, nothing is written
         ' and no message is shown.
-        If System.IO.Directory.Exists(ContactDataDir) Then
+        If System.IO.Directory.Exists(BackupSetDir) Then
 
-            rtbxCampaign.SaveFile(ContactDataDir & TextBoxData, _
+            rtbxCampaign.SaveFile(BackupSetDir & TextBoxData, _
              RichTextBoxStreamType.PlainText)
-            rtbxCategory.SaveFile(ContactDataDir & TextBoxData1, _
+            rtbxCategory.SaveFile(BackupSetDir & TextBoxData1, _
              RichTextBoxStreamType.PlainText)
-            rtbxTitle.SaveFile(ContactDataDir & TextBoxData2, _
+            rtbxTitle.SaveFile(BackupSetDir & TextBoxData2, _
              RichTextBoxStreamType.PlainText)
-            rtbxLink.SaveFile(ContactDataDir & TextBoxData3, _
+            rtbxLink.SaveFile(BackupSetDir & TextBoxData3, _
              RichTextBoxStreamType.PlainText)
-            rtbxWebsite.SaveFile(ContactDataDir & TextBoxData4, _
+            rtbxWebsite.SaveFile(BackupSetDir & TextBoxData4, _
              RichTextBoxStreamType.PlainText)
 
-            rtbxDescription.SaveFile(ContactDataDir & TextBoxData5, _
+            rtbxDescription.SaveFile(BackupSetDir & TextBoxData5, _
              RichTextBoxStreamType.PlainText)
-            rtbxFBThumbnail.SaveFile(ContactDataDir & TextBoxData6, _
+            rtbxFBThumbnail.SaveFile(BackupSetDir & TextBoxData6, _
              RichTextBoxStreamType.PlainText)
 
 
