@@ -127,7 +127,7 @@ Public Class frmMain
     Private Sub cbxBackupSet3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxBackupSet3.TextChanged
 
         Dim BackupsDir, Campaign, Category, Title As String
-        Dim LoadFile, LoadFile1, LoadFile2, LoadFile3, LoadFile4, LoadFile5, LoadFile6 As String
+        Dim CampaignFile, CategoryFile, TitleFile, LinkFile, WebsiteFile, DescriptionFile, FBThumbnailFile As String
 
         BackupsDir = "Backups/"
         Campaign = cbxBackupSet1.Text & "/"
@@ -136,14 +136,14 @@ Public Class frmMain
         ' For example, dropdown texts "Summer", "Shoes" and "Ad 1" give "Backups/Summer/Shoes/Ad
         ' 1/". The seven .txt files are read from that folder.
         Dim BackupSetDir As String = BackupsDir & Campaign & Category & Title
-        LoadFile = "campaign.txt"
-        LoadFile1 = "category.txt"
-        LoadFile2 = "title.txt"
-        LoadFile3 = "link.txt"
-        LoadFile4 = "website.txt"
+        CampaignFile = "campaign.txt"
+        CategoryFile = "category.txt"
+        TitleFile = "title.txt"
+        LinkFile = "link.txt"
+        WebsiteFile = "website.txt"
 
-        LoadFile5 = "description.txt"
-        LoadFile6 = "fb thumbnail.txt"
+        DescriptionFile = "description.txt"
+        FBThumbnailFile = "fb thumbnail.txt"
 
 
         ' Files load in this order. The first missing or unreadable file ends the loading
@@ -159,20 +159,20 @@ Public Class frmMain
                 rtbxFBThumbnail.Clear()
                 ' PlainText stream type reads the file as raw text, matching how SaveFile writes
                 ' it, so no rich formatting is stored.
-                rtbxCampaign.LoadFile(BackupSetDir & LoadFile, _
+                rtbxCampaign.LoadFile(BackupSetDir & CampaignFile, _
                  RichTextBoxStreamType.PlainText)
-                rtbxCategory.LoadFile(BackupSetDir & LoadFile1, _
+                rtbxCategory.LoadFile(BackupSetDir & CategoryFile, _
                  RichTextBoxStreamType.PlainText)
-                rtbxTitle.LoadFile(BackupSetDir & LoadFile2, _
+                rtbxTitle.LoadFile(BackupSetDir & TitleFile, _
                  RichTextBoxStreamType.PlainText)
-                rtbxLink.LoadFile(BackupSetDir & LoadFile3, _
+                rtbxLink.LoadFile(BackupSetDir & LinkFile, _
                  RichTextBoxStreamType.PlainText)
-                rtbxWebsite.LoadFile(BackupSetDir & LoadFile4, _
+                rtbxWebsite.LoadFile(BackupSetDir & WebsiteFile, _
                  RichTextBoxStreamType.PlainText)
 
-                rtbxDescription.LoadFile(BackupSetDir & LoadFile5, _
+                rtbxDescription.LoadFile(BackupSetDir & DescriptionFile, _
                  RichTextBoxStreamType.PlainText)
-                rtbxFBThumbnail.LoadFile(BackupSetDir & LoadFile6, _
+                rtbxFBThumbnail.LoadFile(BackupSetDir & FBThumbnailFile, _
                  RichTextBoxStreamType.PlainText)
             End If
         Catch ex As Exception
@@ -232,7 +232,7 @@ Public Class frmMain
     Private Sub tmrCreateNew_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrCreateNew.Tick
 
         Dim BackupsDir, Campaign, Category, Title As String
-        Dim TextBoxData, TextBoxData1, TextBoxData2, TextBoxData3, TextBoxData4, TextBoxData5, TextBoxData6 As String
+        Dim CampaignFile, CategoryFile, TitleFile, LinkFile, WebsiteFile, DescriptionFile, FBThumbnailFile As String
 
         BackupsDir = "Backups/"
         Campaign = rtbxCampaign.Text & "/"
@@ -241,14 +241,14 @@ Public Class frmMain
         ' The path comes from the three text boxes, not from the dropdowns. Whatever is typed
         ' there names the folder, e.g. "Backups/Summer/Shoes/Ad 1/".
         Dim BackupSetDir As String = BackupsDir & Campaign & Category & Title
-        TextBoxData = "campaign.txt"
-        TextBoxData1 = "category.txt"
-        TextBoxData2 = "title.txt"
-        TextBoxData3 = "link.txt"
-        TextBoxData4 = "website.txt"
+        CampaignFile = "campaign.txt"
+        CategoryFile = "category.txt"
+        TitleFile = "title.txt"
+        LinkFile = "link.txt"
+        WebsiteFile = "website.txt"
 
-        TextBoxData5 = "description.txt"
-        TextBoxData6 = "fb thumbnail.txt"
+        DescriptionFile = "description.txt"
+        FBThumbnailFile = "fb thumbnail.txt"
 
         ' A missing folder is the only case that writes anything, and CreateDirectory also creates
         ' any missing parent levels, "Backups/" included. An existing folder is left untouched and
@@ -258,29 +258,29 @@ Public Class frmMain
                 System.IO.Directory.CreateDirectory(BackupSetDir)
                 ' Dispose releases the handle straight away. File.Create holds the file open with no
                 ' sharing, so the SaveFile calls below could not open it while that stream was alive.
-                System.IO.File.Create(BackupSetDir & TextBoxData).Dispose()
-                System.IO.File.Create(BackupSetDir & TextBoxData1).Dispose()
-                System.IO.File.Create(BackupSetDir & TextBoxData2).Dispose()
-                System.IO.File.Create(BackupSetDir & TextBoxData3).Dispose()
-                System.IO.File.Create(BackupSetDir & TextBoxData4).Dispose()
+                System.IO.File.Create(BackupSetDir & CampaignFile).Dispose()
+                System.IO.File.Create(BackupSetDir & CategoryFile).Dispose()
+                System.IO.File.Create(BackupSetDir & TitleFile).Dispose()
+                System.IO.File.Create(BackupSetDir & LinkFile).Dispose()
+                System.IO.File.Create(BackupSetDir & WebsiteFile).Dispose()
 
-                System.IO.File.Create(BackupSetDir & TextBoxData5).Dispose()
-                System.IO.File.Create(BackupSetDir & TextBoxData6).Dispose()
+                System.IO.File.Create(BackupSetDir & DescriptionFile).Dispose()
+                System.IO.File.Create(BackupSetDir & FBThumbnailFile).Dispose()
 
-                rtbxCampaign.SaveFile(BackupSetDir & TextBoxData, _
+                rtbxCampaign.SaveFile(BackupSetDir & CampaignFile, _
                  RichTextBoxStreamType.PlainText)
-                rtbxCategory.SaveFile(BackupSetDir & TextBoxData1, _
+                rtbxCategory.SaveFile(BackupSetDir & CategoryFile, _
                  RichTextBoxStreamType.PlainText)
-                rtbxTitle.SaveFile(BackupSetDir & TextBoxData2, _
+                rtbxTitle.SaveFile(BackupSetDir & TitleFile, _
                  RichTextBoxStreamType.PlainText)
-                rtbxLink.SaveFile(BackupSetDir & TextBoxData3, _
+                rtbxLink.SaveFile(BackupSetDir & LinkFile, _
                  RichTextBoxStreamType.PlainText)
-                rtbxWebsite.SaveFile(BackupSetDir & TextBoxData4, _
+                rtbxWebsite.SaveFile(BackupSetDir & WebsiteFile, _
                  RichTextBoxStreamType.PlainText)
 
-                rtbxDescription.SaveFile(BackupSetDir & TextBoxData5, _
+                rtbxDescription.SaveFile(BackupSetDir & DescriptionFile, _
                  RichTextBoxStreamType.PlainText)
-                rtbxFBThumbnail.SaveFile(BackupSetDir & TextBoxData6, _
+                rtbxFBThumbnail.SaveFile(BackupSetDir & FBThumbnailFile, _
                  RichTextBoxStreamType.PlainText)
 
 
@@ -342,7 +342,7 @@ Public Class frmMain
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
 
         Dim BackupsDir, Campaign, Category, Title As String
-        Dim TextBoxData, TextBoxData1, TextBoxData2, TextBoxData3, TextBoxData4, TextBoxData5, TextBoxData6 As String
+        Dim CampaignFile, CategoryFile, TitleFile, LinkFile, WebsiteFile, DescriptionFile, FBThumbnailFile As String
 
         BackupsDir = "Backups/"
         Campaign = rtbxCampaign.Text & "/"
@@ -351,33 +351,33 @@ Public Class frmMain
         ' As in Create New, the target folder is named by the current Campaign, Category and Title
         ' text, not by the dropdown selection.
         Dim BackupSetDir As String = BackupsDir & Campaign & Category & Title
-        TextBoxData = "campaign.txt"
-        TextBoxData1 = "category.txt"
-        TextBoxData2 = "title.txt"
-        TextBoxData3 = "link.txt"
-        TextBoxData4 = "website.txt"
+        CampaignFile = "campaign.txt"
+        CategoryFile = "category.txt"
+        TitleFile = "title.txt"
+        LinkFile = "link.txt"
+        WebsiteFile = "website.txt"
 
-        TextBoxData5 = "description.txt"
-        TextBoxData6 = "fb thumbnail.txt"
+        DescriptionFile = "description.txt"
+        FBThumbnailFile = "fb thumbnail.txt"
 
         ' Save only overwrites an existing set. If the folder does not exist, nothing is written
         ' and no message is shown.
         If System.IO.Directory.Exists(BackupSetDir) Then
 
-            rtbxCampaign.SaveFile(BackupSetDir & TextBoxData, _
+            rtbxCampaign.SaveFile(BackupSetDir & CampaignFile, _
              RichTextBoxStreamType.PlainText)
-            rtbxCategory.SaveFile(BackupSetDir & TextBoxData1, _
+            rtbxCategory.SaveFile(BackupSetDir & CategoryFile, _
              RichTextBoxStreamType.PlainText)
-            rtbxTitle.SaveFile(BackupSetDir & TextBoxData2, _
+            rtbxTitle.SaveFile(BackupSetDir & TitleFile, _
              RichTextBoxStreamType.PlainText)
-            rtbxLink.SaveFile(BackupSetDir & TextBoxData3, _
+            rtbxLink.SaveFile(BackupSetDir & LinkFile, _
              RichTextBoxStreamType.PlainText)
-            rtbxWebsite.SaveFile(BackupSetDir & TextBoxData4, _
+            rtbxWebsite.SaveFile(BackupSetDir & WebsiteFile, _
              RichTextBoxStreamType.PlainText)
 
-            rtbxDescription.SaveFile(BackupSetDir & TextBoxData5, _
+            rtbxDescription.SaveFile(BackupSetDir & DescriptionFile, _
              RichTextBoxStreamType.PlainText)
-            rtbxFBThumbnail.SaveFile(BackupSetDir & TextBoxData6, _
+            rtbxFBThumbnail.SaveFile(BackupSetDir & FBThumbnailFile, _
              RichTextBoxStreamType.PlainText)
 
 
