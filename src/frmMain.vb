@@ -209,7 +209,6 @@ Public Class frmMain
         ' rtbxTitle in each tick.
         If rtbxCategory.Text = String.Empty Then
             rtbxTitle.Enabled = False
-            rtbxTitle.Enabled = False
         Else
             rtbxTitle.Enabled = True
         End If
