@@ -723,7 +723,7 @@ Public Class frmMain
         Try
             Dim WC As New Net.WebClient()
             ' DownloadString blocks the UI thread until the response arrives.
-            Dim UpdaterInfo As String = WC.DownloadString("http://www.sample-tools.example/products/installs/AdflyLinkMemorizerVersion.txt").ToString 'Grab File Online
+            Dim UpdaterInfo As String = WC.DownloadString("http://www.sample-tools.example/products/installs/AdflyLinkMemorizerVersion.txt") 'Grab File Online
 
             ' The downloaded file may hold other text around the version string, but not digits that
             ' make it part of a longer version, such as "11.0.0.0" around "1.0.0.0".
